@@ -658,6 +658,9 @@ Public Class frmMassCalculator
         Dim msgMsgb As String = "b) O volume de água que vai para a barragem"
         Dim msgMsgc As String = "c) A recuperação metalúrgica"
         Dim msgMsgFinal As String = "Esses valores de recuperação em massa e metalúrgica estão bons?"
+        Dim RandomNumbers As New Random()
+        MessageBox.Show(msgMsg1 & alimentacao & msgMsg2 & RandomNumbers.Next(20, 60) & msgMsg3 & tAlimentacao & msgMsg4 & recupCFMassa & msgMsg5 & tRejeito & msgMsg6 &
+                        Environment.NewLine & msgMsg76 & Environment.NewLine & msgMsgb & Environment.NewLine & msgMsgc & Environment.NewLine & Environment.NewLine & msgMsgFinal, "Ex. Escrito")
 
     End Sub
 End Class
