@@ -7,6 +7,11 @@ Public Class FlowsheetTests
         Return stream.Controls.OfType(Of TextBox)().Select(Function(box) box.Text).ToArray()
     End Function
 
+    ' The 24 boxes of feed, concentrate and tailings.
+    Private Shared Function AllBoxes(flux As frmFluxograma) As IEnumerable(Of TextBox)
+        Return {flux.grpboxAlimentacao, flux.grpboxConcentrado, flux.GroupBox3}.SelectMany(Function(g) g.Controls.OfType(Of TextBox)())
+    End Function
+
     ' Unlocks the window with Resetar, types the feed and concentrate values and clicks Calcular.
     Private Function Calculate(flux As frmFluxograma, feed As String(), concentrate As String()) As List(Of String())
         flux.btnReset.PerformClick()
@@ -28,8 +33,7 @@ Public Class FlowsheetTests
         Assert.Equal({"100", "200", "50", "100", "2", "2", "1.5", "133.33"}, Values(flux.grpboxAlimentacao))
         Assert.Equal({"20", "50", "40", "30", "8", "1.6", "1.25", "40"}, Values(flux.grpboxConcentrado))
         Assert.Equal({"80", "150", "53.33", "70", "0.5", "0.4", "1.61", "93.33"}, Values(flux.GroupBox3))
-        Assert.All({flux.grpboxAlimentacao, flux.grpboxConcentrado, flux.GroupBox3}.SelectMany(Function(g) g.Controls.OfType(Of TextBox)()),
-                   Sub(box) Assert.True(box.ReadOnly, box.Name))
+        Assert.All(AllBoxes(flux), Sub(box) Assert.True(box.ReadOnly, box.Name))
     End Sub
 
     <Fact>
@@ -59,8 +63,7 @@ Public Class FlowsheetTests
         flux.btnReset.PerformClick()
         Assert.Equal(kept, Values(flux.grpboxAlimentacao))
         Assert.Equal(Enumerable.Repeat("0", 16), Values(flux.grpboxConcentrado).Concat(Values(flux.GroupBox3)))
-        Assert.All({flux.grpboxAlimentacao, flux.grpboxConcentrado, flux.GroupBox3}.SelectMany(Function(g) g.Controls.OfType(Of TextBox)()),
-                   Sub(box) Assert.False(box.ReadOnly, box.Name))
+        Assert.All(AllBoxes(flux), Sub(box) Assert.False(box.ReadOnly, box.Name))
         Assert.False(flux.radSaveConc.Checked Or flux.radSaveRej.Checked)
     End Sub
 
