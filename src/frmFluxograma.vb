@@ -3,44 +3,43 @@ Public Class frmFluxograma
     ''' <summary>
     ''' Works out the missing values of one separation step. A zero in any box counts as unknown, so
     ''' a real zero can't be entered as a given. The Text to Double conversions below use the
-    ''' current culture, and empty or non-numeric text makes them throw before anything is worked
-    ''' out.
+    ''' current culture, and empty or non-numeric text reads as 0, so as unknown.
     ''' </summary>
     Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
 
         'Se a roti for selecionada, e uma ou mais células não possuirem valores, o programa, divide, multiplica ou subtrai para 
         'descobrir o que falta.
 
-        Dim SolAlim As Double = txtSolAlim.Text
-        Dim PolpaAlim As Double = txtPolpaAlim.Text
-        Dim PerctSolAlim As Double = txtperctSolAlim.Text
-        Dim AguaAlim As Double = txtAguaAlim.Text
-        Dim MUAlim As Double = txtMUAlim.Text
-        Dim TeorA As Double = txtTeorA.Text
-        Dim DPolpaAlim As Double = txtDPolpaAlim.Text
-        Dim VolPolpaAlim As Double = txtVolPolpaAlim.Text
+        Dim SolAlim As Double = If(IsNumeric(txtSolAlim.Text), txtSolAlim.Text, 0)
+        Dim PolpaAlim As Double = If(IsNumeric(txtPolpaAlim.Text), txtPolpaAlim.Text, 0)
+        Dim PerctSolAlim As Double = If(IsNumeric(txtperctSolAlim.Text), txtperctSolAlim.Text, 0)
+        Dim AguaAlim As Double = If(IsNumeric(txtAguaAlim.Text), txtAguaAlim.Text, 0)
+        Dim MUAlim As Double = If(IsNumeric(txtMUAlim.Text), txtMUAlim.Text, 0)
+        Dim TeorA As Double = If(IsNumeric(txtTeorA.Text), txtTeorA.Text, 0)
+        Dim DPolpaAlim As Double = If(IsNumeric(txtDPolpaAlim.Text), txtDPolpaAlim.Text, 0)
+        Dim VolPolpaAlim As Double = If(IsNumeric(txtVolPolpaAlim.Text), txtVolPolpaAlim.Text, 0)
 
-        Dim SolConc As Double = txtSolConc.Text
-        Dim PolpaConc As Double = txtPolpaConc.Text
-        Dim PerctSolConc As Double = txtPerctSolConc.Text
+        Dim SolConc As Double = If(IsNumeric(txtSolConc.Text), txtSolConc.Text, 0)
+        Dim PolpaConc As Double = If(IsNumeric(txtPolpaConc.Text), txtPolpaConc.Text, 0)
+        Dim PerctSolConc As Double = If(IsNumeric(txtPerctSolConc.Text), txtPerctSolConc.Text, 0)
         ' TeorC holds the concentrate water figure from txtVolAguaCon, not a grade. The
         ' concentrate grade is kept in Teor1.
-        Dim TeorC As Double = txtVolAguaCon.Text
-        Dim MUConc As Double = txtMUConc.Text
-        Dim Teor1 As Double = txtTeorC.Text
-        Dim DPolpaConc As Double = txtDPolpaConc.Text
-        Dim VolPolpaConc As Double = txtVolPolpaConc.Text
+        Dim TeorC As Double = If(IsNumeric(txtVolAguaCon.Text), txtVolAguaCon.Text, 0)
+        Dim MUConc As Double = If(IsNumeric(txtMUConc.Text), txtMUConc.Text, 0)
+        Dim Teor1 As Double = If(IsNumeric(txtTeorC.Text), txtTeorC.Text, 0)
+        Dim DPolpaConc As Double = If(IsNumeric(txtDPolpaConc.Text), txtDPolpaConc.Text, 0)
+        Dim VolPolpaConc As Double = If(IsNumeric(txtVolPolpaConc.Text), txtVolPolpaConc.Text, 0)
 
-        Dim SolRej As Double = txtSolRej.Text
-        Dim PolpaRej As Double = txtPolpaRej.Text
-        Dim PerctSolRej As Double = txtPerctSolRej.Text
+        Dim SolRej As Double = If(IsNumeric(txtSolRej.Text), txtSolRej.Text, 0)
+        Dim PolpaRej As Double = If(IsNumeric(txtPolpaRej.Text), txtPolpaRej.Text, 0)
+        Dim PerctSolRej As Double = If(IsNumeric(txtPerctSolRej.Text), txtPerctSolRej.Text, 0)
         ' TeorR holds the tailings water figure from txtVolAguaRej. The tailings grade is kept in
         ' Teor2.
-        Dim TeorR As Double = txtVolAguaRej.Text
-        Dim MURej As Double = txtMURej.Text
-        Dim Teor2 As Double = txtTeorR.Text
-        Dim DPolpaRej As Double = txtDPolpaRej.Text
-        Dim VolPolpaRej As Double = txtVolPolpaRej.Text
+        Dim TeorR As Double = If(IsNumeric(txtVolAguaRej.Text), txtVolAguaRej.Text, 0)
+        Dim MURej As Double = If(IsNumeric(txtMURej.Text), txtMURej.Text, 0)
+        Dim Teor2 As Double = If(IsNumeric(txtTeorR.Text), txtTeorR.Text, 0)
+        Dim DPolpaRej As Double = If(IsNumeric(txtDPolpaRej.Text), txtDPolpaRej.Text, 0)
+        Dim VolPolpaRej As Double = If(IsNumeric(txtVolPolpaRej.Text), txtVolPolpaRej.Text, 0)
 
         ' Each rule only uses values known at that moment, so a value found late in one pass
         ' reaches the earlier rules on the next pass. There are 26 passes in all. Rules also

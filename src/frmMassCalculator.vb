@@ -127,49 +127,48 @@ Public Class frmMassCalculator
             '"Orbita" os dados da tabela circularmente
             If chkAlim.Checked = True Then
                 ' The String to Double conversion is implicit and follows the current culture.
-                ' Text that is not a number throws InvalidCastException, which nothing here
-                ' catches.
-                Alim = txtAlim.Text
+                ' Empty or non-numeric text reads as 0, that is, as unknown.
+                Alim = If(IsNumeric(txtAlim.Text), txtAlim.Text, 0)
             End If
 
             If chkConc.Checked = True Then
-                Conc = txtConc.Text
+                Conc = If(IsNumeric(txtConc.Text), txtConc.Text, 0)
             End If
 
             If chkRej.Checked = True Then
-                Rej = txtRej.Text
+                Rej = If(IsNumeric(txtRej.Text), txtRej.Text, 0)
             End If
 
             If chkRecmass.Checked = True Then
-                Recmass = txtRecmass.Text
+                Recmass = If(IsNumeric(txtRecmass.Text), txtRecmass.Text, 0)
             End If
 
             If chkMet.Checked = True Then
-                Recmet = txtRecmet.Text
+                Recmet = If(IsNumeric(txtRecmet.Text), txtRecmet.Text, 0)
             End If
 
             If chkTa.Checked = True Then
-                ta = txtTa.Text
+                ta = If(IsNumeric(txtTa.Text), txtTa.Text, 0)
             End If
 
             If chkTc.Checked = True Then
-                tc = txtTc.Text
+                tc = If(IsNumeric(txtTc.Text), txtTc.Text, 0)
             End If
 
             If chkTr.Checked = True Then
-                tr = txtTr.Text
+                tr = If(IsNumeric(txtTr.Text), txtTr.Text, 0)
             End If
 
             If chkUtilAlim.Checked = True Then
-                UtilAlim = txtUtilAlim.Text
+                UtilAlim = If(IsNumeric(txtUtilAlim.Text), txtUtilAlim.Text, 0)
             End If
 
             If chkUtilConc.Checked = True Then
-                UtilConc = txtUtilConc.Text
+                UtilConc = If(IsNumeric(txtUtilConc.Text), txtUtilConc.Text, 0)
             End If
 
             If chkUtilRej.Checked = True Then
-                UtilRej = txtUtilRej.Text
+                UtilRej = If(IsNumeric(txtUtilRej.Text), txtUtilRej.Text, 0)
             End If
 
             '"Quebra do calculo"
@@ -279,8 +278,8 @@ Public Class frmMassCalculator
 
         Message = "Um ou mais parâmetros resultaram em zero, reveja os valores digitados se você precisa do cálculo completo."
 
-        ' Only exact zeros raise the message. Negative results are shown without a warning.
-        If Alim = 0 Or Conc = 0 Or Rej = 0 Or Recmass = 0 Or Recmet = 0 Or ta = 0 Or tc = 0 Or tr = 0 Or UtilAlim = 0 Or UtilConc = 0 Or UtilRej = 0 Then
+        ' Zeros and negative results raise the message, as the help on error messages says.
+        If Alim <= 0 Or Conc <= 0 Or Rej <= 0 Or Recmass <= 0 Or Recmet <= 0 Or ta <= 0 Or tc <= 0 Or tr <= 0 Or UtilAlim <= 0 Or UtilConc <= 0 Or UtilRej <= 0 Then
             MessageBox.Show(Message)
         End If
 
@@ -564,7 +563,7 @@ Public Class frmMassCalculator
 
         Message = "Um ou mais parâmetros resultaram em zero ou valores negativos, reveja os valores digitados se você precisa do cálculo completo"
 
-        ' Unlike the calculation, this check also flags negative values, which arise when the
+        ' Like the calculation, this check also flags negative values, which arise when the
         ' contained tailings mass comes out below zero.
         If alimrandom <= 0 Or concrandom <= 0 Or Recmassrandom <= 0 Or recmass <= 0 Or recmet <= 0 Or ta <= 0 Or tc <= 0 Or tr <= 0 Or utilalim <= 0 Or UtilConc <= 0 Or UtilRej <= 0 Then
             MessageBox.Show(Message)

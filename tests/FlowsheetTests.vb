@@ -38,7 +38,7 @@ Public Class FlowsheetTests
 
     <Fact>
     Public Sub CalculateWithoutConcentrateDensityWarnsOfZeros()
-        Dim box = Example(ShownFlowsheet(), concentrateDensity:="0").Single()
+        Dim box = Example(ShownFlowsheet(), concentrateDensity:="").Single()
         Assert.Equal("Um ou mais parâmetros resultaram em zero, reveja os valores digitados se você precisa do cálculo completo.", box(0))
     End Sub
 

@@ -60,7 +60,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub CalculateWithTooFewValuesWarnsOfZeros()
         Dim main = ShownMain()
-        Dim boxes = Calculate(main, main.chkAlim, main.txtAlim, "250", main.chkRecmass, main.txtRecmass, "20")
+        Dim boxes = Calculate(main, main.chkAlim, main.txtAlim, "250", main.chkRecmass, main.txtRecmass, "20", main.chkTa, main.txtTa, "")
         Assert.Equal("50", main.txtConc.Text)
         Assert.Equal("200", main.txtRej.Text)
         Assert.Equal("0", main.txtTa.Text)
