@@ -22,22 +22,18 @@ Public Class frmFluxograma
         Dim SolConc As Double = If(IsNumeric(txtSolConc.Text), txtSolConc.Text, 0)
         Dim PolpaConc As Double = If(IsNumeric(txtPolpaConc.Text), txtPolpaConc.Text, 0)
         Dim PerctSolConc As Double = If(IsNumeric(txtPerctSolConc.Text), txtPerctSolConc.Text, 0)
-        ' TeorC holds the concentrate water figure from txtVolAguaCon, not a grade. The
-        ' concentrate grade is kept in Teor1.
-        Dim TeorC As Double = If(IsNumeric(txtVolAguaCon.Text), txtVolAguaCon.Text, 0)
+        Dim AguaConc As Double = If(IsNumeric(txtVolAguaCon.Text), txtVolAguaCon.Text, 0)
         Dim MUConc As Double = If(IsNumeric(txtMUConc.Text), txtMUConc.Text, 0)
-        Dim Teor1 As Double = If(IsNumeric(txtTeorC.Text), txtTeorC.Text, 0)
+        Dim TeorC As Double = If(IsNumeric(txtTeorC.Text), txtTeorC.Text, 0)
         Dim DPolpaConc As Double = If(IsNumeric(txtDPolpaConc.Text), txtDPolpaConc.Text, 0)
         Dim VolPolpaConc As Double = If(IsNumeric(txtVolPolpaConc.Text), txtVolPolpaConc.Text, 0)
 
         Dim SolRej As Double = If(IsNumeric(txtSolRej.Text), txtSolRej.Text, 0)
         Dim PolpaRej As Double = If(IsNumeric(txtPolpaRej.Text), txtPolpaRej.Text, 0)
         Dim PerctSolRej As Double = If(IsNumeric(txtPerctSolRej.Text), txtPerctSolRej.Text, 0)
-        ' TeorR holds the tailings water figure from txtVolAguaRej. The tailings grade is kept in
-        ' Teor2.
-        Dim TeorR As Double = If(IsNumeric(txtVolAguaRej.Text), txtVolAguaRej.Text, 0)
+        Dim AguaRej As Double = If(IsNumeric(txtVolAguaRej.Text), txtVolAguaRej.Text, 0)
         Dim MURej As Double = If(IsNumeric(txtMURej.Text), txtMURej.Text, 0)
-        Dim Teor2 As Double = If(IsNumeric(txtTeorR.Text), txtTeorR.Text, 0)
+        Dim TeorR As Double = If(IsNumeric(txtTeorR.Text), txtTeorR.Text, 0)
         Dim DPolpaRej As Double = If(IsNumeric(txtDPolpaRej.Text), txtDPolpaRej.Text, 0)
         Dim VolPolpaRej As Double = If(IsNumeric(txtVolPolpaRej.Text), txtVolPolpaRej.Text, 0)
 
@@ -68,16 +64,15 @@ Public Class frmFluxograma
             If PolpaConc <> 0 And PolpaRej <> 0 Then
                 PolpaAlim = PolpaConc + PolpaRej
             End If
-            ' This is the water balance, feed against the two outputs, using TeorC and TeorR as
-            ' the water figures.
-            If AguaAlim <> 0 And TeorC <> 0 Then
-                TeorR = AguaAlim - TeorC
+            ' This is the water balance, feed against the two outputs.
+            If AguaAlim <> 0 And AguaConc <> 0 Then
+                AguaRej = AguaAlim - AguaConc
             End If
-            If AguaAlim <> 0 And TeorR <> 0 Then
-                TeorC = AguaAlim - TeorR
+            If AguaAlim <> 0 And AguaRej <> 0 Then
+                AguaConc = AguaAlim - AguaRej
             End If
-            If TeorC <> 0 And TeorR <> 0 Then
-                AguaAlim = TeorC + TeorR
+            If AguaConc <> 0 And AguaRej <> 0 Then
+                AguaAlim = AguaConc + AguaRej
             End If
             If MUAlim <> 0 And MUConc <> 0 Then
                 MURej = MUAlim - MUConc
@@ -174,24 +169,24 @@ Public Class frmFluxograma
                 TeorA = MUAlim / SolAlim * 100
             End If
 
-            If Teor1 <> 0 And SolConc <> 0 Then
-                MUConc = SolConc * Teor1 / 100
+            If TeorC <> 0 And SolConc <> 0 Then
+                MUConc = SolConc * TeorC / 100
             End If
-            If Teor1 <> 0 And MUConc <> 0 Then
-                SolConc = MUConc * 100 / Teor1
+            If TeorC <> 0 And MUConc <> 0 Then
+                SolConc = MUConc * 100 / TeorC
             End If
             If SolConc <> 0 And MUConc <> 0 Then
-                Teor1 = MUConc / SolConc * 100
+                TeorC = MUConc / SolConc * 100
             End If
 
-            If Teor2 <> 0 And SolRej <> 0 Then
-                MURej = SolRej * Teor2 / 100
+            If TeorR <> 0 And SolRej <> 0 Then
+                MURej = SolRej * TeorR / 100
             End If
-            If Teor2 <> 0 And MURej <> 0 Then
-                SolRej = MURej * 100 / Teor2
+            If TeorR <> 0 And MURej <> 0 Then
+                SolRej = MURej * 100 / TeorR
             End If
             If SolRej <> 0 And MURej <> 0 Then
-                Teor2 = MURej / SolRej * 100
+                TeorR = MURej / SolRej * 100
             End If
 
             ' Water is pulp minus solids. Example: 200 t/h of pulp with 100 t/h of solids gives
@@ -207,23 +202,23 @@ Public Class frmFluxograma
             End If
 
             If PolpaConc <> 0 And SolConc <> 0 Then
-                TeorC = PolpaConc - SolConc
+                AguaConc = PolpaConc - SolConc
             End If
-            If PolpaConc <> 0 And TeorC <> 0 Then
-                SolConc = PolpaConc - TeorC
+            If PolpaConc <> 0 And AguaConc <> 0 Then
+                SolConc = PolpaConc - AguaConc
             End If
-            If SolConc <> 0 And TeorC <> 0 Then
-                PolpaConc = SolConc + TeorC
+            If SolConc <> 0 And AguaConc <> 0 Then
+                PolpaConc = SolConc + AguaConc
             End If
 
             If PolpaRej <> 0 And SolRej <> 0 Then
-                TeorR = PolpaRej - SolRej
+                AguaRej = PolpaRej - SolRej
             End If
-            If PolpaRej <> 0 And TeorR <> 0 Then
-                SolRej = PolpaRej - TeorR
+            If PolpaRej <> 0 And AguaRej <> 0 Then
+                SolRej = PolpaRej - AguaRej
             End If
-            If SolRej <> 0 And TeorR <> 0 Then
-                PolpaRej = SolRej + TeorR
+            If SolRej <> 0 And AguaRej <> 0 Then
+                PolpaRej = SolRej + AguaRej
             End If
 
         Next
@@ -241,18 +236,18 @@ Public Class frmFluxograma
 
         txtPolpaConc.Text = Math.Round(PolpaConc, 2)
         txtSolConc.Text = Math.Round(SolConc, 2)
-        txtVolAguaCon.Text = Math.Round(TeorC, 2)
+        txtVolAguaCon.Text = Math.Round(AguaConc, 2)
         txtPerctSolConc.Text = Math.Round(PerctSolConc, 2)
-        txtTeorC.Text = Math.Round(Teor1, 2)
+        txtTeorC.Text = Math.Round(TeorC, 2)
         txtMUConc.Text = Math.Round(MUConc, 2)
         txtDPolpaConc.Text = Math.Round(DPolpaConc, 2)
         txtVolPolpaConc.Text = Math.Round(VolPolpaConc, 2)
 
         txtPolpaRej.Text = Math.Round(PolpaRej, 2)
         txtSolRej.Text = Math.Round(SolRej, 2)
-        txtVolAguaRej.Text = Math.Round(TeorR, 2)
+        txtVolAguaRej.Text = Math.Round(AguaRej, 2)
         txtPerctSolRej.Text = Math.Round(PerctSolRej, 2)
-        txtTeorR.Text = Math.Round(Teor2, 2)
+        txtTeorR.Text = Math.Round(TeorR, 2)
         txtMURej.Text = Math.Round(MURej, 2)
         txtDPolpaRej.Text = Math.Round(DPolpaRej, 2)
         txtVolPolpaRej.Text = Math.Round(VolPolpaRej, 2)
@@ -288,7 +283,7 @@ Public Class frmFluxograma
 
         ' Runs after the results have already been written. It only warns when some value is still
         ' zero, and it doesn't undo anything.
-        If SolAlim = 0 Or PolpaAlim = 0 Or PerctSolAlim = 0 Or AguaAlim = 0 Or MUAlim = 0 Or TeorA = 0 Or DPolpaAlim = 0 Or VolPolpaAlim = 0 Or SolConc = 0 Or PolpaConc = 0 Or PerctSolConc = 0 Or TeorC = 0 Or MUConc = 0 Or Teor1 = 0 Or DPolpaConc = 0 Or VolPolpaConc = 0 Or SolRej = 0 Or PolpaRej = 0 Or PerctSolRej = 0 Or TeorR = 0 Or MURej = 0 Or Teor2 = 0 Or DPolpaRej = 0 Or VolPolpaRej = 0 Then
+        If SolAlim = 0 Or PolpaAlim = 0 Or PerctSolAlim = 0 Or AguaAlim = 0 Or MUAlim = 0 Or TeorA = 0 Or DPolpaAlim = 0 Or VolPolpaAlim = 0 Or SolConc = 0 Or PolpaConc = 0 Or PerctSolConc = 0 Or AguaConc = 0 Or MUConc = 0 Or TeorC = 0 Or DPolpaConc = 0 Or VolPolpaConc = 0 Or SolRej = 0 Or PolpaRej = 0 Or PerctSolRej = 0 Or AguaRej = 0 Or MURej = 0 Or TeorR = 0 Or DPolpaRej = 0 Or VolPolpaRej = 0 Then
 
             MessageBox.Show("Um ou mais parâmetros resultaram em zero, reveja os valores digitados se você precisa do cálculo completo.")
             'O uso do 'if...then...end if' aqui permitiu com que caso um resultado fosse zero, uma mensagem fosse exibida.
