@@ -292,7 +292,7 @@ Public Class frmFluxograma
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnCloseAll.Click
+    Private Sub btnCloseAll_Click(sender As Object, e As EventArgs) Handles btnCloseAll.Click
 
         ' Closes this form first, then frmMassCalculator.
         Me.Close()

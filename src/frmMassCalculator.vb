@@ -1,5 +1,5 @@
 Public Class frmMassCalculator
-    Private Sub CbAlim_CheckedChanged(sender As Object, e As EventArgs) Handles chkAlim.CheckedChanged
+    Private Sub chkAlim_CheckedChanged(sender As Object, e As EventArgs) Handles chkAlim.CheckedChanged
         ' The calculation never reads unchecked boxes. Writing "0" on uncheck restores the box's
         ' designer text, so a later check starts from zero.
         If chkAlim.Checked = True Then
@@ -34,7 +34,7 @@ Public Class frmMassCalculator
         txtRej.Focus()
     End Sub
 
-    Private Sub chkbRecmass_CheckedChanged(sender As Object, e As EventArgs) Handles chkRecmass.CheckedChanged
+    Private Sub chkRecmass_CheckedChanged(sender As Object, e As EventArgs) Handles chkRecmass.CheckedChanged
         If chkRecmass.Checked = True Then
             txtRecmass.Visible = True
         Else
@@ -389,7 +389,7 @@ Public Class frmMassCalculator
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnFluxograma.Click
+    Private Sub btnFluxograma_Click(sender As Object, e As EventArgs) Handles btnFluxograma.Click
         frmFluxograma.Show()
     End Sub
 
@@ -397,7 +397,7 @@ Public Class frmMassCalculator
     ''' Fills every box with one random set of values for an exercise, derived through the same
     ''' rules as the calculation, then locks the boxes as a calculation does.
     ''' </summary>
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles btnCreateRandom.Click
+    Private Sub btnCreateRandom_Click(sender As Object, e As EventArgs) Handles btnCreateRandom.Click
         Dim RandomNumbers As New Random()
         txtAlim.Visible = True
         txtConc.Visible = True
