@@ -418,7 +418,7 @@ Public Class frmMassCalculator
         txtAlim.Text = alimrandom
 
         Dim concrandom As Double
-        Dim Recmassrandom As Double
+        Dim rejrandom As Double
         ' The concentrate is 40 to 74 percent of the feed.
         concrandom = alimrandom * RandomNumbers.Next(40, 75) / 100
         Dim ta, tr, tc, recmass, recmet, utilalim, UtilConc, UtilRej As Double
@@ -445,22 +445,20 @@ Public Class frmMassCalculator
         Loop Until counter > 500
 
 
-        ' Recmassrandom holds the tailings mass here: the tailings rules use it and it is shown in
-        ' txtRej.
         Dim counter2 As Integer = 0
         Do
-            ' Recmassrandom is still zero on the first pass, so this rule is skipped and the next
+            ' rejrandom is still zero on the first pass, so this rule is skipped and the next
             ' one sets it to feed minus concentrate.
-            If concrandom <> 0 And Recmassrandom <> 0 Then 'Cálculando em "L", através de Conc e Rejeito
-                alimrandom = concrandom + Recmassrandom
+            If concrandom <> 0 And rejrandom <> 0 Then 'Cálculando em "L", através de Conc e Rejeito
+                alimrandom = concrandom + rejrandom
             End If
 
             If alimrandom <> 0 And concrandom <> 0 Then 'Cálculando Rejeito, a partir de "L" e Conc
-                Recmassrandom = alimrandom - concrandom
+                rejrandom = alimrandom - concrandom
             End If
 
-            If alimrandom <> 0 And Recmassrandom <> 0 Then 'Cálculando Conc, a partir de "L" e Rejeito
-                concrandom = alimrandom - Recmassrandom
+            If alimrandom <> 0 And rejrandom <> 0 Then 'Cálculando Conc, a partir de "L" e Rejeito
+                concrandom = alimrandom - rejrandom
             End If
 
             If alimrandom <> 0 And concrandom <> 0 Then 'Cálculando Recmass (Recuperação mássica)
@@ -511,16 +509,16 @@ Public Class frmMassCalculator
                 UtilConc = concrandom * tc / 100
             End If
 
-            If UtilRej <> 0 And Recmassrandom <> 0 Then 'Cálculando Teor Rej. através Util Rej. e Rej.
-                tr = UtilRej / Recmassrandom * 100
+            If UtilRej <> 0 And rejrandom <> 0 Then 'Cálculando Teor Rej. através Util Rej. e Rej.
+                tr = UtilRej / rejrandom * 100
             End If
 
             If UtilRej <> 0 And tr <> 0 Then 'Cálculando Rej. através Util. Rej. e Teor Rej.
-                Recmassrandom = UtilRej / tr * 100
+                rejrandom = UtilRej / tr * 100
             End If
 
-            If tr <> 0 And Recmassrandom <> 0 Then 'Cálculando Util. Rej. através Teor Rej. eRej.
-                UtilRej = Recmassrandom * tr / 100
+            If tr <> 0 And rejrandom <> 0 Then 'Cálculando Util. Rej. através Teor Rej. eRej.
+                UtilRej = rejrandom * tr / 100
             End If
 
             If utilalim <> 0 And UtilConc <> 0 Then 'Cálculando Util. Rej. através Util. Alim. eConc.
@@ -565,13 +563,13 @@ Public Class frmMassCalculator
 
         ' Like the calculation, this check also flags negative values, which arise when the
         ' contained tailings mass comes out below zero.
-        If alimrandom <= 0 Or concrandom <= 0 Or Recmassrandom <= 0 Or recmass <= 0 Or recmet <= 0 Or ta <= 0 Or tc <= 0 Or tr <= 0 Or utilalim <= 0 Or UtilConc <= 0 Or UtilRej <= 0 Then
+        If alimrandom <= 0 Or concrandom <= 0 Or rejrandom <= 0 Or recmass <= 0 Or recmet <= 0 Or ta <= 0 Or tc <= 0 Or tr <= 0 Or utilalim <= 0 Or UtilConc <= 0 Or UtilRej <= 0 Then
             MessageBox.Show(Message)
         End If
 
         txtAlim.Text = Math.Round(alimrandom, 2)
         txtConc.Text = Math.Round(concrandom, 2)
-        txtRej.Text = Math.Round(Recmassrandom, 2)
+        txtRej.Text = Math.Round(rejrandom, 2)
         txtRecmass.Text = Math.Round(recmass, 2)
         txtRecmet.Text = Math.Round(recmet, 2)
         txtTa.Text = Math.Round(ta, 2)
