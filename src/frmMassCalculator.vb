@@ -329,7 +329,7 @@ Public Class frmMassCalculator
     End Sub
 
     Private Sub CriadorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CriadorToolStripMenuItem.Click
-        FrmCreator.Show()
+        frmCreator.Show()
     End Sub
 
     ''' <summary>
@@ -651,13 +651,13 @@ Public Class frmMassCalculator
         Dim msgMsg4 As String = "%. Se a planta possui uma recuperação mássica de "
         Dim msgMsg5 As String = "%. E o teor no rejeito é de "
         Dim msgMsg6 As String = "%. Calcule:"
-        Dim msgMsg76 As String = "a) O teor no concentrado"
+        Dim msgMsga As String = "a) O teor no concentrado"
         Dim msgMsgb As String = "b) O volume de água que vai para a barragem"
         Dim msgMsgc As String = "c) A recuperação metalúrgica"
         Dim msgMsgFinal As String = "Esses valores de recuperação em massa e metalúrgica estão bons?"
         Dim RandomNumbers As New Random()
         MessageBox.Show(msgMsg1 & alimentacao & msgMsg2 & RandomNumbers.Next(20, 60) & msgMsg3 & tAlimentacao & msgMsg4 & recupCFMassa & msgMsg5 & tRejeito & msgMsg6 &
-                        Environment.NewLine & msgMsg76 & Environment.NewLine & msgMsgb & Environment.NewLine & msgMsgc & Environment.NewLine & Environment.NewLine & msgMsgFinal, "Ex. Escrito")
+                        Environment.NewLine & msgMsga & Environment.NewLine & msgMsgb & Environment.NewLine & msgMsgc & Environment.NewLine & Environment.NewLine & msgMsgFinal, "Ex. Escrito")
 
     End Sub
 End Class
